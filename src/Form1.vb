@@ -290,6 +290,7 @@ Public Class Form1
             v = Convert.ToInt64(r, 16).ToString
         Catch ex As Exception
             MessageBox.Show("Not a valid math formula for a double.")
+            Exit Sub
         End Try
 
         r = v
@@ -305,11 +306,12 @@ Public Class Form1
             decNum = Convert.ToUInt64(r)
         Catch ex As Exception
             MessageBox.Show("Not a valid math formula for a double.")
+            Exit Sub
         End Try
 
         ' This is repeated halving with each remainder prepended. For example, 6 gives the
         ' remainders 0, 1, 1, which read as "110".
-        Do While (decNum <> 0)
+        Do
             If (decNum Mod 2) = 0 Then
                 residue = 0
             Else
@@ -321,7 +323,7 @@ Public Class Form1
             Catch ex As Exception
                 MessageBox.Show("Not a valid math formula for a double.")
             End Try
-        Loop
+        Loop While (decNum <> 0)
         r = binNum
         v = r
         TextBox1.Text = v + vbNewLine

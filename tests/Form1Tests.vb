@@ -55,6 +55,7 @@ Public Class Form1Tests
     <Theory>
     <InlineData("6 Bin", "110")>
     <InlineData("F F Dec Bin", "11111111")>
+    <InlineData("0 Bin", "0")>
     Public Sub BinShowsTheBinaryDigitsOfTheEntry(keys As String, expected As String)
         Assert.Equal(expected, Press(keys))
     End Sub
@@ -66,10 +67,11 @@ Public Class Form1Tests
     End Sub
 
     <Theory>
-    <InlineData("Dec")>
-    <InlineData("1 + Dec")>
-    Public Sub DecOnAnEntryThatIsNoHexShowsTheMessage(keys As String)
+    <InlineData("Dec", "2")>
+    <InlineData("1 + Dec", "3")>
+    Public Sub DecOnAnEntryThatIsNoHexShowsTheMessageAndKeepsTheEntry(keys As String, expected As String)
         Assert.Equal(Invalid, Message(keys))
+        Assert.Equal(expected, Press("2 Enter"))
     End Sub
 
     <Theory>
