@@ -125,10 +125,11 @@ Public Class Form1
     End Sub
 
     Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
-        las = eval_func(r)
-        TextBox1.AppendText(vbNewLine + las)
+        Dim st As String = eval_func(r)
+        If st IsNot Nothing Then las = st
+        TextBox1.AppendText(vbNewLine + st)
         TextBox1.AppendText(vbNewLine)
-        ' r is emptied whether or not evaluation succeeded, and las keeps the result for Ans.
+        ' r is emptied whether or not evaluation succeeded, and las keeps the last result for Ans.
         r = ""
 
     End Sub
@@ -279,6 +280,8 @@ Public Class Form1
         Catch ex As Exception
             MessageBox.Show("Not a valid math formula for a double.")
         End Try
+        ' eval_func has shown the message and returns Nothing when the expression fails; the entry stays.
+        If v Is Nothing Then Exit Sub
 
         r = v
         TextBox1.Text = v + vbNewLine
